@@ -291,7 +291,7 @@ Public Class frmAds
                                 ButtonBorderStyle.Solid, myColor, myThickness, ButtonBorderStyle.Solid, myColor, myThickness, ButtonBorderStyle.Solid)
     End Sub
 
-    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Me.Close()
     End Sub
 

@@ -1,0 +1,48 @@
+Public Class AdsTests
+    Private Function Opened() As frmAds
+        Dim f As New frmAds()
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub OpensAtLowerRightWithHeaderColour()
+        Using f = Opened()
+            Dim area = SystemInformation.WorkingArea
+            Assert.Equal(New Point(area.Right - f.Width - 5, area.Bottom - f.Height), f.Location)
+            Assert.Equal(ColorTranslator.FromHtml("#40B8AF").ToArgb(), f.Panel2.BackColor.ToArgb())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClosesOnTheHundredAndTwentiethSecond()
+        Dim f = Opened()
+        For tick = 1 To 119
+            Raise(f.Timer3, "OnTick")
+        Next
+        Assert.False(f.IsDisposed)
+        Raise(f.Timer3, "OnTick")
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub CrossShrinksThePopupUntilItCloses()
+        Dim f = Opened()
+        Raise(f.Label2, "OnClick")
+        Assert.True(f.Timer2.Enabled)
+        For tick = 1 To 100
+            If f.IsDisposed Then Exit For
+            Dim height = f.Height
+            Raise(f.Timer2, "OnTick")
+            If Not f.IsDisposed Then Assert.True(f.Height < height)
+        Next
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClickCloses()
+        Dim f = Opened()
+        Raise(f.btnExit, "OnClick")
+        Assert.True(f.IsDisposed)
+    End Sub
+End Class
