@@ -1,13 +1,7 @@
 Public Class AdsTests
-    Private Function Opened() As frmAds
-        Dim f As New frmAds()
-        f.Show()
-        Return f
-    End Function
-
     <Fact>
     Public Sub OpensAtLowerRightWithHeaderColour()
-        Using f = Opened()
+        Using f = Opened(Of frmAds)()
             Dim area = SystemInformation.WorkingArea
             Assert.Equal(New Point(area.Right - f.Width - 5, area.Bottom - f.Height), f.Location)
             Assert.Equal(ColorTranslator.FromHtml("#40B8AF").ToArgb(), f.Panel2.BackColor.ToArgb())
@@ -16,7 +10,7 @@ Public Class AdsTests
 
     <Fact>
     Public Sub ClosesOnTheHundredAndTwentiethSecond()
-        Dim f = Opened()
+        Dim f = Opened(Of frmAds)()
         For tick = 1 To 119
             Raise(f.Timer3, "OnTick")
         Next
@@ -27,7 +21,7 @@ Public Class AdsTests
 
     <Fact>
     Public Sub CrossShrinksThePopupUntilItCloses()
-        Dim f = Opened()
+        Dim f = Opened(Of frmAds)()
         Raise(f.Label2, "OnClick")
         Assert.True(f.Timer2.Enabled)
         For tick = 1 To 100
@@ -41,7 +35,7 @@ Public Class AdsTests
 
     <Fact>
     Public Sub ExitClickCloses()
-        Dim f = Opened()
+        Dim f = Opened(Of frmAds)()
         Raise(f.btnExit, "OnClick")
         Assert.True(f.IsDisposed)
     End Sub
