@@ -287,7 +287,7 @@ Public Class frmAds
 
         Dim myColor As Color = Color.DarkBlue
         ' Call the ControlPaint.DrawBorder method to draw the border.
-        ControlPaint.DrawBorder(e.Graphics, e.ClipRectangle, myColor, myThickness, ButtonBorderStyle.Solid, myColor, myThickness, _
+        ControlPaint.DrawBorder(e.Graphics, Panel3.ClientRectangle, myColor, myThickness, ButtonBorderStyle.Solid, myColor, myThickness, _
                                 ButtonBorderStyle.Solid, myColor, myThickness, ButtonBorderStyle.Solid, myColor, myThickness, ButtonBorderStyle.Solid)
     End Sub
 
@@ -327,7 +327,7 @@ Public Class frmAds
 
         Dim myColor As Color = Color.DarkGreen
         ' Call the ControlPaint.DrawBorder method to draw the border.
-        ControlPaint.DrawBorder(e.Graphics, e.ClipRectangle, myColor, myThickness, ButtonBorderStyle.Solid, myColor, myThickness, _
+        ControlPaint.DrawBorder(e.Graphics, Panel1.ClientRectangle, myColor, myThickness, ButtonBorderStyle.Solid, myColor, myThickness, _
                                 ButtonBorderStyle.Solid, myColor, myThickness, ButtonBorderStyle.Solid, myColor, myThickness, ButtonBorderStyle.Solid)
     End Sub
 

@@ -47,7 +47,7 @@ Public Class AboutTests
     End Sub
 
     <Fact>
-    Public Sub SupportLinkOpensAMailInOutlookModally()
+    Public Sub SupportLinkOpensAMailToItsAddressInOutlookModally()
         Dim output As New IO.StringWriter()
         Dim console = System.Console.Out
         Using f = Opened(Of frmAbout)()
@@ -58,7 +58,7 @@ Public Class AboutTests
                 System.Console.SetOut(console)
             End Try
         End Using
-        Assert.Contains("Outlook stand-in: would show", output.ToString())
+        Assert.Contains("Outlook stand-in: would show a mail to 'support@vendor-site.example'", output.ToString())
         Assert.Contains(", modal", output.ToString())
     End Sub
 End Class

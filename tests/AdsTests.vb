@@ -1,10 +1,18 @@
 Public Class AdsTests
     <Fact>
-    Public Sub OpensAtLowerRightWithHeaderColour()
+    Public Sub OpensAtLowerRightWithHeaderColourAndBorders()
         Using f = Opened(Of frmAds)()
             Dim area = SystemInformation.WorkingArea
             Assert.Equal(New Point(area.Right - f.Width - 5, area.Bottom - f.Height), f.Location)
             Assert.Equal(ColorTranslator.FromHtml("#40B8AF").ToArgb(), f.Panel2.BackColor.ToArgb())
+            ' A repaint of a part of a panel still draws the border at the panel's edges.
+            For Each panel In {f.Panel1, f.Panel3}
+                Using shot As New Bitmap(panel.Width, panel.Height), g = Graphics.FromImage(shot)
+                    Raise(panel, "OnPaint", New PaintEventArgs(g, New Rectangle(10, 10, 20, 20)))
+                    Assert.NotEqual(0, shot.GetPixel(panel.Width - 1, panel.Height - 1).A)
+                    Assert.Equal(0, shot.GetPixel(10, 10).A)
+                End Using
+            Next
         End Using
     End Sub
 
