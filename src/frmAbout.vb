@@ -55,8 +55,7 @@ Public Class frmAbout
             objApp = CreateObject("Outlook.Application")
 
             If Not objApp Is Nothing Then
-                ' 0 is the same item type as olMailItem in setEmailSend.
-                objMsg = objApp.CreateItem(0)
+                objMsg = objApp.CreateItem(Outlook.OlItemType.olMailItem)
                 objMsg.To = LinkLabel1.Text
 
                 ' True opens the window modally, so this handler waits until the user closes the
