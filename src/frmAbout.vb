@@ -79,16 +79,14 @@ Public Class frmAbout
         oMsg.To = sTo
         oMsg.CC = sCC
 
-        Dim iAttachSource As String = sFilename
-        Dim iAttachDisplayname As String = sDisplayname
         ' In VB, Nothing compares equal to "", so either one skips the attachment.
         If sFilename <> "" Then
             Dim oAttachs As Outlook.Attachments
             Dim oAttach As Outlook.Attachment
             ' Setting the position to the body length places the attachment after the body text.
-            Dim iPosition As Integer = Int(sBody.Length)
+            Dim iPosition As Integer = sBody.Length
             oAttachs = oMsg.Attachments
-            oAttach = oAttachs.Add(iAttachSource, , iPosition, iAttachDisplayname)
+            oAttach = oAttachs.Add(sFilename, , iPosition, sDisplayname)
 
         End If
 
