@@ -104,8 +104,6 @@ Public Class frmAds
         ' zoom.
         If WebBrowser1.Width > CInt(pswaWidthInt / 20) And WebBrowser1.Width < CInt(pswaWidthInt / 7.76) Or WebBrowser1.Height > CInt(pswaHeightInt / 20) And WebBrowser1.Height < CInt(pswaHeightInt / 4.44) Then
             Try
-                Dim cmdTarget, cmdExecOpt
-                cmdTarget = Nothing
                 Dim x As Object
                 x = WebBrowser1.ActiveXInstance
                 ' Late-bound call on the ActiveX object, so this compiles only with Option Strict
@@ -126,8 +124,6 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 7.76) And WebBrowser1.Width < CInt(pswaWidthInt / 5.42) Or WebBrowser1.Height > CInt(pswaHeightInt / 4.44) And WebBrowser1.Height < CInt(pswaHeightInt / 3.64) Then
             Try
-                Dim cmdTarget, cmdExecOpt
-                cmdTarget = Nothing
                 Dim x As Object
                 x = WebBrowser1.ActiveXInstance
                 x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 20, IntPtr.Zero)
@@ -141,8 +137,6 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 5.42) And WebBrowser1.Width < CInt(pswaWidthInt / 3.87) Or WebBrowser1.Height > CInt(pswaHeightInt / 3.64) And WebBrowser1.Height < CInt(pswaHeightInt / 2.84) Then
             Try
-                Dim cmdTarget, cmdExecOpt
-                cmdTarget = Nothing
                 Dim x As Object
                 x = WebBrowser1.ActiveXInstance
                 x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 30, IntPtr.Zero)
@@ -156,8 +150,6 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 3.87) And WebBrowser1.Width < CInt(pswaWidthInt / 2.97) Or WebBrowser1.Height > CInt(pswaHeightInt / 2.84) And WebBrowser1.Height < CInt(pswaHeightInt / 2.4) Then
             Try
-                Dim cmdTarget, cmdExecOpt
-                cmdTarget = Nothing
                 Dim x As Object
                 x = WebBrowser1.ActiveXInstance
                 x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 40, IntPtr.Zero)
@@ -171,8 +163,6 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 2.97) And WebBrowser1.Width < CInt(pswaWidthInt / 2.58) Or WebBrowser1.Height > CInt(pswaHeightInt / 2.4) And WebBrowser1.Height < CInt(pswaHeightInt / 2.13) Then
             Try
-                Dim cmdTarget, cmdExecOpt
-                cmdTarget = Nothing
                 Dim x As Object
                 x = WebBrowser1.ActiveXInstance
                 x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 50, IntPtr.Zero)
@@ -186,8 +176,6 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 2.58) And WebBrowser1.Width < CInt(pswaWidthInt / 2.23) Or WebBrowser1.Height > CInt(pswaHeightInt / 2.13) And WebBrowser1.Height < CInt(pswaHeightInt / 1.85) Then
             Try
-                Dim cmdTarget, cmdExecOpt
-                cmdTarget = Nothing
                 Dim x As Object
                 x = WebBrowser1.ActiveXInstance
                 x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 60, IntPtr.Zero)
@@ -201,8 +189,6 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 2.23) And WebBrowser1.Width < CInt(pswaWidthInt / 1.89) Or WebBrowser1.Height > CInt(pswaHeightInt / 1.85) And WebBrowser1.Height < CInt(pswaHeightInt / 1.64) Then
             Try
-                Dim cmdTarget, cmdExecOpt
-                cmdTarget = Nothing
                 Dim x As Object
                 x = WebBrowser1.ActiveXInstance
                 x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 70, IntPtr.Zero)
@@ -216,8 +202,6 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 1.89) And WebBrowser1.Width < CInt(pswaWidthInt / 1.6) Or WebBrowser1.Height > CInt(pswaHeightInt / 1.64) And WebBrowser1.Height < CInt(pswaHeightInt / 1.53) Then
             Try
-                Dim cmdTarget, cmdExecOpt
-                cmdTarget = Nothing
                 Dim x As Object
                 x = WebBrowser1.ActiveXInstance
                 x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 80, IntPtr.Zero)
@@ -231,8 +215,6 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 1.6) And WebBrowser1.Width < CInt(pswaWidthInt / 1.2) Or WebBrowser1.Height > CInt(pswaHeightInt / 1.53) And WebBrowser1.Height < CInt(pswaHeightInt / 1.16) Then
             Try
-                Dim cmdTarget, cmdExecOpt
-                cmdTarget = Nothing
                 Dim x As Object
                 x = WebBrowser1.ActiveXInstance
                 x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 90, IntPtr.Zero)
@@ -248,8 +230,6 @@ Public Class frmAds
         ' uses AndAlso.
         If WebBrowser1.Width > CInt(pswaWidthInt / 1.2) AndAlso WebBrowser1.Height > CInt(pswaHeightInt / 1.16) Then
             Try
-                Dim cmdTarget, cmdExecOpt
-                cmdTarget = Nothing
                 Dim x As Object
                 x = WebBrowser1.ActiveXInstance
                 x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 100, IntPtr.Zero)
