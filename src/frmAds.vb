@@ -104,12 +104,10 @@ Public Class frmAds
         ' zoom.
         If WebBrowser1.Width > CInt(pswaWidthInt / 20) And WebBrowser1.Width < CInt(pswaWidthInt / 7.76) Or WebBrowser1.Height > CInt(pswaHeightInt / 20) And WebBrowser1.Height < CInt(pswaHeightInt / 4.44) Then
             Try
-                Dim x As Object
-                x = WebBrowser1.ActiveXInstance
                 ' Late-bound call on the ActiveX object, so this compiles only with Option Strict
                 ' Off, and a missing member fails at run time into the Catch. The zoom percent is
                 ' passed as the input argument.
-                x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 10, IntPtr.Zero)
+                WebBrowser1.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 10, IntPtr.Zero)
             Catch ex As System.Exception
                 MsgBox(ex.Message)
             End Try
@@ -124,9 +122,7 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 7.76) And WebBrowser1.Width < CInt(pswaWidthInt / 5.42) Or WebBrowser1.Height > CInt(pswaHeightInt / 4.44) And WebBrowser1.Height < CInt(pswaHeightInt / 3.64) Then
             Try
-                Dim x As Object
-                x = WebBrowser1.ActiveXInstance
-                x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 20, IntPtr.Zero)
+                WebBrowser1.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 20, IntPtr.Zero)
             Catch ex As System.Exception
                 MsgBox(ex.Message)
             End Try
@@ -137,9 +133,7 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 5.42) And WebBrowser1.Width < CInt(pswaWidthInt / 3.87) Or WebBrowser1.Height > CInt(pswaHeightInt / 3.64) And WebBrowser1.Height < CInt(pswaHeightInt / 2.84) Then
             Try
-                Dim x As Object
-                x = WebBrowser1.ActiveXInstance
-                x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 30, IntPtr.Zero)
+                WebBrowser1.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 30, IntPtr.Zero)
             Catch ex As System.Exception
                 MsgBox(ex.Message)
             End Try
@@ -150,9 +144,7 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 3.87) And WebBrowser1.Width < CInt(pswaWidthInt / 2.97) Or WebBrowser1.Height > CInt(pswaHeightInt / 2.84) And WebBrowser1.Height < CInt(pswaHeightInt / 2.4) Then
             Try
-                Dim x As Object
-                x = WebBrowser1.ActiveXInstance
-                x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 40, IntPtr.Zero)
+                WebBrowser1.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 40, IntPtr.Zero)
             Catch ex As System.Exception
                 MsgBox(ex.Message)
             End Try
@@ -163,9 +155,7 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 2.97) And WebBrowser1.Width < CInt(pswaWidthInt / 2.58) Or WebBrowser1.Height > CInt(pswaHeightInt / 2.4) And WebBrowser1.Height < CInt(pswaHeightInt / 2.13) Then
             Try
-                Dim x As Object
-                x = WebBrowser1.ActiveXInstance
-                x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 50, IntPtr.Zero)
+                WebBrowser1.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 50, IntPtr.Zero)
             Catch ex As System.Exception
                 MsgBox(ex.Message)
             End Try
@@ -176,9 +166,7 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 2.58) And WebBrowser1.Width < CInt(pswaWidthInt / 2.23) Or WebBrowser1.Height > CInt(pswaHeightInt / 2.13) And WebBrowser1.Height < CInt(pswaHeightInt / 1.85) Then
             Try
-                Dim x As Object
-                x = WebBrowser1.ActiveXInstance
-                x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 60, IntPtr.Zero)
+                WebBrowser1.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 60, IntPtr.Zero)
             Catch ex As System.Exception
                 MsgBox(ex.Message)
             End Try
@@ -189,9 +177,7 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 2.23) And WebBrowser1.Width < CInt(pswaWidthInt / 1.89) Or WebBrowser1.Height > CInt(pswaHeightInt / 1.85) And WebBrowser1.Height < CInt(pswaHeightInt / 1.64) Then
             Try
-                Dim x As Object
-                x = WebBrowser1.ActiveXInstance
-                x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 70, IntPtr.Zero)
+                WebBrowser1.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 70, IntPtr.Zero)
             Catch ex As System.Exception
                 MsgBox(ex.Message)
             End Try
@@ -202,9 +188,7 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 1.89) And WebBrowser1.Width < CInt(pswaWidthInt / 1.6) Or WebBrowser1.Height > CInt(pswaHeightInt / 1.64) And WebBrowser1.Height < CInt(pswaHeightInt / 1.53) Then
             Try
-                Dim x As Object
-                x = WebBrowser1.ActiveXInstance
-                x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 80, IntPtr.Zero)
+                WebBrowser1.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 80, IntPtr.Zero)
             Catch ex As System.Exception
                 MsgBox(ex.Message)
             End Try
@@ -215,9 +199,7 @@ Public Class frmAds
         End If
         If WebBrowser1.Width > CInt(pswaWidthInt / 1.6) And WebBrowser1.Width < CInt(pswaWidthInt / 1.2) Or WebBrowser1.Height > CInt(pswaHeightInt / 1.53) And WebBrowser1.Height < CInt(pswaHeightInt / 1.16) Then
             Try
-                Dim x As Object
-                x = WebBrowser1.ActiveXInstance
-                x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 90, IntPtr.Zero)
+                WebBrowser1.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 90, IntPtr.Zero)
             Catch ex As System.Exception
                 MsgBox(ex.Message)
             End Try
@@ -230,9 +212,7 @@ Public Class frmAds
         ' uses AndAlso.
         If WebBrowser1.Width > CInt(pswaWidthInt / 1.2) AndAlso WebBrowser1.Height > CInt(pswaHeightInt / 1.16) Then
             Try
-                Dim x As Object
-                x = WebBrowser1.ActiveXInstance
-                x.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 100, IntPtr.Zero)
+                WebBrowser1.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, execOpt.OLECMDEXECOPT_PROMPTUSER, 100, IntPtr.Zero)
             Catch ex As System.Exception
                 MsgBox(ex.Message)
             End Try
