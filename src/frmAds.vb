@@ -259,15 +259,15 @@ Public Class frmAds
 
     End Sub
 
-    Dim minute As Integer = 0
+    Dim seconds As Integer = 0
     ''' <summary>
-    ''' With Timer3 at 1000 ms, each tick adds one to minute, so 120 ticks close the form after
+    ''' With Timer3 at 1000 ms, each tick adds one to seconds, so 120 ticks close the form after
     ''' about two minutes.
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         Try
-            minute = minute + 1
-            If minute >= 120 Then
+            seconds = seconds + 1
+            If seconds >= 120 Then
                 ' Stopped first so that no further tick calls Close again on a closing form.
                 Timer3.Stop()
                 Me.Close()
